@@ -1,0 +1,13 @@
+Public Class ResourceTests
+
+    <Fact>
+    Public Sub EveryImageIsABitmap()
+        Dim images = GetType(My.Resources.Resources).GetProperties(BindingFlags.Static Or BindingFlags.NonPublic).
+            Where(Function(p) p.PropertyType Is GetType(Bitmap)).ToList()
+        Assert.Equal(15, images.Count)
+        For Each image In images
+            Assert.IsType(Of Bitmap)(image.GetValue(Nothing))
+        Next
+    End Sub
+
+End Class
