@@ -11,12 +11,15 @@ Public Class ResourceTests
     End Sub
 
     <Fact>
-    Public Sub EveryTextIsPresent()
-        Dim texts = GetType(My.Resources.English).GetProperties(BindingFlags.Static Or BindingFlags.NonPublic).
-            Where(Function(p) p.PropertyType Is GetType(String)).ToList()
-        Assert.Equal(198, texts.Count)
-        For Each prop In texts
-            Assert.False(String.IsNullOrEmpty(CStr(prop.GetValue(Nothing))), "English." & prop.Name)
+    Public Sub EveryTextIsPresentInEveryLanguage()
+        For Each language In {GetType(My.Resources.English), GetType(My.Resources.Chinese), GetType(My.Resources.French),
+                              GetType(My.Resources.German), GetType(My.Resources.Portuguese), GetType(My.Resources.Spanish)}
+            Dim texts = language.GetProperties(BindingFlags.Static Or BindingFlags.NonPublic).
+                Where(Function(p) p.PropertyType Is GetType(String)).ToList()
+            Assert.NotEmpty(texts)
+            For Each prop In texts
+                Assert.False(String.IsNullOrEmpty(CStr(prop.GetValue(Nothing))), language.Name & "." & prop.Name)
+            Next
         Next
     End Sub
 
