@@ -8,5 +8,10 @@ Namespace My
         
         Public Sub New()
         End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.MainForm
+        End Sub
     End Class
 End Namespace
